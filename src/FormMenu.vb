@@ -52,8 +52,8 @@ Public Class FormMenu
 
     Private Sub ButtonPackVerify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPackVerify.Click
         If CheckLogin() = True Then
-            Using _FormTransaction As New FormTransaction
-                FormPackVerify.ShowDialog()
+            Using _FormPackVerify As New FormPackVerify
+                _FormPackVerify.ShowDialog()
             End Using
         Else
             Using _LoginForm As New FormLogin

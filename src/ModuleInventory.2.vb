@@ -1,13 +1,13 @@
 Imports System.Collections.Generic
 Imports Scanner.Communication
 
-Module ModuleInventory
+Partial Module ModuleInventory
 	Public Username As String = ""
 	Public Authenticate As AuthentClass
 	Public _DialogResult As DialogResult = DialogResult.None
 	Public Function SubmitRequest(ByVal _Data As Dictionary(Of String, Object)) As Collections.Specialized.ListDictionary
 		Try
-			Dim psHandler As New PostSubmitter("http://203.0.113.10/ScannerAPI/process.aspx")
+			Dim psHandler As New PostSubmitter(If(Configuration.ConfigurationManager.AppSettings("ScannerAPIUrl"), "http://203.0.113.10/ScannerAPI/process.aspx"))
 
 			'Set Type of Request to Post
 			psHandler.Type = PostSubmitter.PostTypeEnum.Post
@@ -392,6 +392,17 @@ Module ModuleInventory
 	Public Function ProcessVoid(ByVal _Label As String, ByVal VoidGuid As Guid) As Boolean
 		Dim _dsLocAdapter As New InventoryDataSetTableAdapters.LocationsTableAdapter
 		Return ProcessTransaction(_Label, ScannerAPI.TransactionType.Void, "", "", New Guid(_dsLocAdapter.GetNALocation().ToString), VoidGuid)
+	End Function
+	''' <summary>
+	''' Process Pack Verify
+	''' </summary>
+	''' <param name="_Label"></param>
+	''' <param name="Quality">Carried in the transaction's Transfer text</param>
+	''' <returns></returns>
+	''' <remarks></remarks>
+	Public Function ProcessPackVerify(ByVal _Label As String, ByVal Quality As String) As Boolean
+		Dim _dsLocAdapter As New InventoryDataSetTableAdapters.LocationsTableAdapter
+		Return ProcessTransaction(_Label, ScannerAPI.TransactionType.PackVerify, "", Quality, New Guid(_dsLocAdapter.GetNALocation().ToString), Nothing)
 	End Function
 
 	''' <summary>

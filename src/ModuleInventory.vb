@@ -2,7 +2,7 @@ Option Explicit On
 
 Imports System.Data.SqlServerCe
 
-Module ModuleInventory
+Partial Module ModuleInventory
     Public Declare Sub Sleep Lib "coredll.dll" (ByVal dwMilliseconds As System.Int32)
     ''' <summary>
     ''' Windows CE paths have no drive letter, so this database sits at the device root.

@@ -1,0 +1,101 @@
+Imports System.Configuration
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test starts on a new Inventory.sdf made from src/Inventory.sql beside Scanners.exe, where
+''' the table adapters open it, and with nobody logged in.
+''' </summary>
+Public MustInherit Class TestSupport
+    Implements IDisposable
+
+    Protected Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
+    Protected Server As Process
+    Protected ReadOnly ServerLines As New List(Of String)
+
+    Protected Sub New()
+        StopMenuSync()
+        Dim database As String = Path.Combine(Folder, "Inventory.sdf")
+        SqliteConnection.ClearAllPools()
+        File.Delete(database)
+        Using connection As New SqliteConnection("Data Source=" & database)
+            connection.Open()
+            Using command As New SqliteCommand(File.ReadAllText(Path.Combine(Folder, "Inventory.sql")), connection)
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+        ModuleInventory.Authenticate = New AuthentClass
+        ModuleInventory._DialogResult = DialogResult.None
+    End Sub
+
+    ''' <summary>
+    ''' Starts the ScannerAPI stand-in, its data as loaded at start, where the tests' App.config
+    ''' points the program, and collects the line it prints for each request.
+    ''' </summary>
+    Protected Sub StartServer()
+        Dim port As Integer = New Uri(ConfigurationManager.AppSettings("ScannerAPIUrl")).Port
+        Server = Process.Start(New ProcessStartInfo("mono", "ScannerAPI.exe " & port) With {.WorkingDirectory = Folder, .UseShellExecute = False, .RedirectStandardOutput = True})
+        Server.StandardOutput.ReadLine()
+        Dim reader As New Thread(Sub()
+                                     Dim line As String = Server.StandardOutput.ReadLine()
+                                     Do While line IsNot Nothing
+                                         SyncLock ServerLines
+                                             ServerLines.Add(line)
+                                         End SyncLock
+                                         line = Server.StandardOutput.ReadLine()
+                                     Loop
+                                 End Sub) With {.IsBackground = True}
+        reader.Start()
+    End Sub
+
+    ''' <summary>Stops the stand-in: the program then gets no answer.</summary>
+    Protected Sub StopServer()
+        If Server IsNot Nothing AndAlso Not Server.HasExited Then
+            Server.Kill()
+            Server.WaitForExit()
+        End If
+    End Sub
+
+    ''' <summary>The requests the stand-in has printed whose rt is the given one.</summary>
+    Protected Function Requests(ByVal rt As String) As List(Of String)
+        SyncLock ServerLines
+            Return ServerLines.FindAll(Function(line) line.StartsWith("rt=" & rt & " "))
+        End SyncLock
+    End Function
+
+    ''' <summary>The menu's background sync outlives its form; end it so that it does not run into the next test.</summary>
+    Private Shared Sub StopMenuSync()
+        Dim timerField As FieldInfo = GetType(FormMenu).GetField("_SyncTimer", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim runningField As FieldInfo = GetType(FormMenu).GetField("_IsSyncRunning", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim timer As Timer = timerField.GetValue(Nothing)
+        If timer IsNot Nothing Then timer.Dispose()
+        timerField.SetValue(Nothing, Nothing)
+        Do While CBool(runningField.GetValue(Nothing))
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
+    ''' <summary>Runs answer on the modal form of type T once it is open, from inside its dialog loop.</summary>
+    Protected Shared Sub WhenOpen(Of T As Form)(ByVal answer As Action(Of T))
+        Dim poll As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  For Each open As Form In Application.OpenForms
+                                      If TypeOf open Is T AndAlso open.Visible Then
+                                          poll.Stop()
+                                          answer(CType(open, T))
+                                          Exit For
+                                      End If
+                                  Next
+                              End Sub
+        poll.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopServer()
+        StopMenuSync()
+    End Sub
+End Class
