@@ -24,6 +24,7 @@ Public Class FormEdit
 
     Private Sub LoadData()
         lblMessage.Text = ""
+        Me.TextBoxCase.Text = _Row.Item("Label")
         Me.TextBoxLocation.Text = _Row.Item("Location")
         Me.TextBoxMerge.Text = _Row.Item("FGMerge")
         ' Net, tare and gross share one box, e.g. 1234.5, 20 and 1254.5 show as
@@ -64,9 +65,10 @@ Public Class FormEdit
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Only these four columns are written back; weights and void reason are display only.
-        _Row.Item("ReturnDate") = Me.TextBoxDate.Text
+        If Me.TextBoxDate.Text <> "" Then _Row.Item("ReturnDate") = Me.TextBoxDate.Text
         _Row.Item("Location") = Me.TextBoxLocation.Text
         _Row.Item("FGMerge") = Me.TextBoxMerge.Text
         _Row.Item("Status") = Me.TextBoxStatus.Text
+        Call New InventoryDataSetTableAdapters.tblFinishedGoodsTableAdapter().Update(_Row)
     End Sub
 End Class

@@ -144,13 +144,13 @@ Public Class FormLookup
                         TextBoxVoid.Text = ""
                         LabelDate.Visible = True
                         TextBoxDate.Visible = True
-                        TextBoxDate.Text = fgRow.ReturnDate.ToString("yyyy-MM-dd")
+                        TextBoxDate.Text = If(fgRow.IsReturnDateNull, "N/A", fgRow.ReturnDate.ToString("yyyy-MM-dd"))
                     ElseIf String.Compare(fgRow.Status, "Void", True) = 0 Then
                         LabelVoid.Visible = True
                         TextBoxVoid.Visible = True
                         LabelDate.Visible = True
                         TextBoxDate.Visible = True
-                        TextBoxDate.Text = fgRow.ReturnDate.ToString("yyyy-MM-dd")
+                        TextBoxDate.Text = If(fgRow.IsReturnDateNull, "N/A", fgRow.ReturnDate.ToString("yyyy-MM-dd"))
                         Dim vTable As New Scanners.InventoryDataSetTableAdapters.VoidTableAdapter()
                         For Each vRow As InventoryDataSet.VoidRow In (vTable.GetDataByCode(fgRow.VoidCode)).Rows
                             TextBoxVoid.Text = vRow.Reason

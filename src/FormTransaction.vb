@@ -16,17 +16,23 @@ Public Class FormTransaction
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
         ' CurrentRowIndex is -1 when the grid has no current row, as with an empty table.
         If DataGridTransaction.CurrentRowIndex > -1 Then
-            InventoryDataSet.Tables(0).Rows(Me.DataGridTransaction.CurrentRowIndex).Delete()
-            InventoryDataSet.AcceptChanges()
+            InventoryDataSet.Transactions.Rows(Me.DataGridTransaction.CurrentRowIndex).Delete()
+            TransactionsTableAdapter.Update(InventoryDataSet.Transactions)
         End If
     End Sub
 
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
         If DataGridTransaction.CurrentRowIndex > -1 Then
+            Dim label As String = InventoryDataSet.Transactions(Me.DataGridTransaction.CurrentRowIndex).Label
+            Dim goodsAdapter As New InventoryDataSetTableAdapters.tblFinishedGoodsTableAdapter
+            If goodsAdapter.FillByLabelCode(InventoryDataSet.tblFinishedGoods, label) = 0 Then
+                lblMessage.Text = "The case id " + label + " is invalid."
+                Exit Sub
+            End If
             Dim FormEdit As New FormEdit
-            ' The edit form gets a reference to this DataRow, so its changes apply to this
-            ' dataset.
-            FormEdit._Row = InventoryDataSet.Tables(0).Rows(Me.DataGridTransaction.CurrentRowIndex)
+            ' The edit form gets a reference to the case's finished-goods row, so its changes apply
+            ' to this dataset.
+            FormEdit._Row = InventoryDataSet.tblFinishedGoods.Rows(0)
             FormEdit.Show()
         End If
     End Sub

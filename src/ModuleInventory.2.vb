@@ -210,7 +210,7 @@ Partial Module ModuleInventory
 					''Inserting into the internal database
 					If (Not _dsAdapter.GoodsExists(CType(good("rowid"), Integer))) Then
 						_dsAdapter.InsertLabelQuery(CType(good("rowid"), Integer), CType(good("label"), String), CType(good("location"), String), CType(good("fgmerge"), String), _
-						CType(good("rowid"), Nullable(Of Double)), CType(good("status"), String), CType(good("transactiondate"), Nullable(Of DateTime)), CType(good("voidcode"), String), CType(good("tareweight"), Nullable(Of Double)), CType(good("netweight"), Nullable(Of Double)))
+						CType(good("tareweight"), Nullable(Of Double)), CType(good("status"), String), CType(good("transactiondate"), Nullable(Of DateTime)), CType(good("voidcode"), String), CType(good("grossweight"), Nullable(Of Double)), CType(good("netweight"), Nullable(Of Double)))
 					End If
 				Next
 				System.Threading.Thread.Sleep(5000)
@@ -327,7 +327,7 @@ Partial Module ModuleInventory
 		''Validate the response, if valid, then put the data into a transaction data table
 		If _Response Is Nothing OrElse _Response("success") <> True Then
 			Dim _dsTransAdapter As New InventoryDataSetTableAdapters.TransactionsTableAdapter
-			_dsTransAdapter.InsertQuery(_Label, DateTime.Now, Type, "", "", _TransactionGuid, LocationGuid, Authenticate.UserGuid, False, VoidGuid)
+			_dsTransAdapter.InsertQuery(_Label, DateTime.Now, Type, Shipment, Transfer, _TransactionGuid, LocationGuid, Authenticate.UserGuid, False, VoidGuid)
 		End If
 		''Return Ok
 		Return True

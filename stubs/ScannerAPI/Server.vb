@@ -55,6 +55,7 @@ Namespace ScannerAPI
                 Console.WriteLine(String.Join(" ", fields.AllKeys.Select(Function(key) key & "=" & fields(key))) & " -> " & answer("success"))
                 Dim body() As Byte = Text.Encoding.UTF8.GetBytes(New JavaScriptSerializer With {.MaxJsonLength = Integer.MaxValue}.Serialize(answer))
                 context.Response.ContentType = "application/json"
+                context.Response.KeepAlive = False
                 context.Response.OutputStream.Write(body, 0, body.Length)
                 context.Response.Close()
             Loop

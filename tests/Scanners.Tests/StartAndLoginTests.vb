@@ -4,7 +4,7 @@ Public Class StartAndLoginTests
     Inherits TestSupport
 
     <Fact>
-    Public Sub StartSyncsUsersIntoAnEmptyDatabaseAndOpensTheLogin()
+    Public Sub StartSyncsUsersIntoAnEmptyDatabaseOpensTheLoginAndExitCloses()
         StartServer()
         Dim listed As New List(Of String)
         WhenOpen(Of FormLogin)(Sub(login)
@@ -23,7 +23,10 @@ Public Class StartAndLoginTests
                 Threading.Thread.Sleep(100) : waited += 1
             Loop
             Assert.Equal(6, New LocationsTableAdapter().GetData().Count)
-            menu.Close()
+
+            ' Exit ends the program: its start form closes.
+            menu.ButtonReturn.PerformClick()
+            Assert.True(menu.IsDisposed)
         End Using
     End Sub
 

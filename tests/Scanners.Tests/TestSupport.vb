@@ -15,7 +15,7 @@ Public MustInherit Class TestSupport
 
     Protected Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
     Protected Server As Process
-    Protected ReadOnly ServerLines As New List(Of String)
+    Private ReadOnly ServerLines As New List(Of String)
 
     Protected Sub New()
         StopMenuSync()
@@ -34,12 +34,13 @@ Public MustInherit Class TestSupport
 
     ''' <summary>
     ''' Starts the ScannerAPI stand-in, its data as loaded at start, where the tests' App.config
-    ''' points the program, and collects the line it prints for each request.
+    ''' points the program, and collects the lines it prints for each request from then on.
     ''' </summary>
     Protected Sub StartServer()
+        ServerLines.Clear()
         Dim port As Integer = New Uri(ConfigurationManager.AppSettings("ScannerAPIUrl")).Port
-        Server = Process.Start(New ProcessStartInfo("mono", "ScannerAPI.exe " & port) With {.WorkingDirectory = Folder, .UseShellExecute = False, .RedirectStandardOutput = True})
-        Server.StandardOutput.ReadLine()
+        Server = Process.Start(New ProcessStartInfo("mono", "ScannerAPI.exe " & port) With {.WorkingDirectory = Folder, .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        If Server.StandardOutput.ReadLine() Is Nothing Then Throw New InvalidOperationException(Server.StandardError.ReadToEnd())
         Dim reader As New Thread(Sub()
                                      Dim line As String = Server.StandardOutput.ReadLine()
                                      Do While line IsNot Nothing
@@ -62,9 +63,14 @@ Public MustInherit Class TestSupport
 
     ''' <summary>The requests the stand-in has printed whose rt is the given one.</summary>
     Protected Function Requests(ByVal rt As String) As List(Of String)
-        SyncLock ServerLines
-            Return ServerLines.FindAll(Function(line) line.StartsWith("rt=" & rt & " "))
-        End SyncLock
+        For waited As Integer = 0 To 20
+            SyncLock ServerLines
+                Dim found As List(Of String) = ServerLines.FindAll(Function(line) line.StartsWith("rt=" & rt & " "))
+                If found.Count > 0 OrElse waited = 20 Then Return found
+            End SyncLock
+            Thread.Sleep(100)
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>The menu's background sync outlives its form; end it so that it does not run into the next test.</summary>
@@ -84,7 +90,7 @@ Public MustInherit Class TestSupport
         Dim poll As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler poll.Tick, Sub()
                                   For Each open As Form In Application.OpenForms
-                                      If TypeOf open Is T AndAlso open.Visible Then
+                                      If TypeOf open Is T AndAlso open.Visible AndAlso open.Modal Then
                                           poll.Stop()
                                           answer(CType(open, T))
                                           Exit For
@@ -92,6 +98,20 @@ Public MustInherit Class TestSupport
                                   Next
                               End Sub
         poll.Start()
+    End Sub
+
+    ''' <summary>Logs a user in as FormLogin does.</summary>
+    Protected Shared Sub LogIn()
+        ModuleInventory.Authenticate = New AuthentClass With {.Username = "Anna Baker", .UserGuid = New Guid("6f1c2a9e-3b1d-4c55-9a0e-1d2f3a4b5c61"), .Expired = DateTime.Now}
+    End Sub
+
+    ''' <summary>A scan of text on the form's scanner, as the scanner raises it.</summary>
+    Protected Shared Sub Scan(ByVal form As Form, ByVal text As String)
+        Dim scanner As Object = form.GetType().GetProperty("Barcode21", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+        Dim handlers As [Delegate] = GetType(Symbol.Barcode2.Design.Barcode2).GetField("OnScanEvent", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(scanner)
+        Dim scans As New Symbol.Barcode2.ScanDataCollection
+        scans.Add(New Symbol.Barcode2.ScanData(text, Symbol.Barcode2.Results.SUCCESS))
+        handlers.DynamicInvoke(scans)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
