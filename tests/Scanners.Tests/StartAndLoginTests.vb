@@ -57,4 +57,36 @@ Public Class StartAndLoginTests
         End Using
         Assert.Equal(DialogResult.Cancel, ModuleInventory._DialogResult)
     End Sub
+
+    <Fact>
+    Public Sub MenuScreensOpenOnlyAfterALoginAndPackVerifyTakesScansEachTime()
+        Call New UsersTableAdapter().InsertQuery("Anna", "Baker", True, Guid.NewGuid)
+        WhenOpen(Of FormLogin)(Sub(login) login.ButtonReturn.PerformClick())
+        Using menu As New FormMenu
+            menu.Show()
+            Dim locateOpened As Boolean = False
+            WhenOpen(Of FormLocate)(Sub(locate) locateOpened = True)
+            WhenOpen(Of FormLogin)(Sub(login) login.ButtonReturn.PerformClick())
+            menu.ButtonLocate.PerformClick()
+            Assert.False(locateOpened)
+
+            Dim messages As New List(Of String)
+            For press As Integer = 1 To 3
+                If press = 1 Then
+                    WhenOpen(Of FormLogin)(Sub(login)
+                                               login.ListBoxUsers.SelectedIndex = 0
+                                               login.ButtonLogin.PerformClick()
+                                           End Sub)
+                End If
+                WhenOpen(Of FormPackVerify)(Sub(pack)
+                                                Scan(pack, "100200301")
+                                                messages.Add(pack.lblMessage.Text)
+                                                pack.Close()
+                                            End Sub)
+                menu.ButtonPackVerify.PerformClick()
+            Next
+            Assert.Equal(Enumerable.Repeat("Box label has been entered.", 3), messages)
+            menu.Close()
+        End Using
+    End Sub
 End Class

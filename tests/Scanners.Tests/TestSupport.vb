@@ -16,6 +16,7 @@ Public MustInherit Class TestSupport
     Protected Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
     Protected Server As Process
     Private ReadOnly ServerLines As New List(Of String)
+    Private Shared ReadOnly Polls As New List(Of Windows.Forms.Timer)
 
     Protected Sub New()
         StopMenuSync()
@@ -88,6 +89,7 @@ Public MustInherit Class TestSupport
     ''' <summary>Runs answer on the modal form of type T once it is open, from inside its dialog loop.</summary>
     Protected Shared Sub WhenOpen(Of T As Form)(ByVal answer As Action(Of T))
         Dim poll As New Windows.Forms.Timer With {.Interval = 50}
+        Polls.Add(poll)
         AddHandler poll.Tick, Sub()
                                   For Each open As Form In Application.OpenForms
                                       If TypeOf open Is T AndAlso open.Visible AndAlso open.Modal Then
@@ -115,6 +117,8 @@ Public MustInherit Class TestSupport
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Polls.ForEach(Sub(poll) poll.Dispose())
+        Polls.Clear()
         StopServer()
         StopMenuSync()
     End Sub
