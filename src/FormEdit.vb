@@ -3,8 +3,8 @@ Imports System.Data.SqlServerCe
 
 Public Class FormEdit
     ''' <summary>
-    ''' Must be set before the form is shown; LoadData reads it and Save writes edits straight back
-    ''' into it.
+    ''' Must be set before the form is shown; LoadData reads it and Save writes edits back into it
+    ''' and stores it in the local tblFinishedGoods.
     ''' </summary>
     Public _Row As DataRow
 
