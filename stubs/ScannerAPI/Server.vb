@@ -37,12 +37,7 @@ Namespace ScannerAPI
 
         Public Sub Run()
             Do While Listener.IsListening
-                Dim context As HttpListenerContext
-                Try
-                    context = Listener.GetContext()
-                Catch ex As HttpListenerException
-                    Exit Do
-                End Try
+                Dim context As HttpListenerContext = Listener.GetContext()
                 Dim fields As NameValueCollection
                 Using reader As New StreamReader(context.Request.InputStream)
                     fields = HttpUtility.ParseQueryString(reader.ReadToEnd())
@@ -59,10 +54,6 @@ Namespace ScannerAPI
                 context.Response.OutputStream.Write(body, 0, body.Length)
                 context.Response.Close()
             Loop
-        End Sub
-
-        Public Sub [Stop]()
-            Listener.Close()
         End Sub
 
         Private Function Handle(ByVal fields As NameValueCollection, ByRef data As Object) As Boolean

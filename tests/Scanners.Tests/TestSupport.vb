@@ -64,14 +64,15 @@ Public MustInherit Class TestSupport
 
     ''' <summary>The requests the stand-in has printed whose rt is the given one.</summary>
     Protected Function Requests(ByVal rt As String) As List(Of String)
+        Dim found As List(Of String) = Nothing
         For waited As Integer = 0 To 20
             SyncLock ServerLines
-                Dim found As List(Of String) = ServerLines.FindAll(Function(line) line.StartsWith("rt=" & rt & " "))
-                If found.Count > 0 OrElse waited = 20 Then Return found
+                found = ServerLines.FindAll(Function(line) line.StartsWith("rt=" & rt & " "))
             End SyncLock
+            If found.Count > 0 Then Exit For
             Thread.Sleep(100)
         Next
-        Return Nothing
+        Return found
     End Function
 
     ''' <summary>The menu's background sync outlives its form; end it so that it does not run into the next test.</summary>
