@@ -14,15 +14,16 @@ Public Class FormTransaction
     End Sub
 
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
-        ' CurrentRowIndex is -1 when the grid has no current row, as with an empty table.
-        If DataGridTransaction.CurrentRowIndex > -1 Then
+        ' CurrentRowIndex is -1 when the grid has no current row, and past the rows on the grid's
+        ' add-new row, as with an empty table.
+        If DataGridTransaction.CurrentRowIndex > -1 AndAlso DataGridTransaction.CurrentRowIndex < InventoryDataSet.Transactions.Rows.Count Then
             InventoryDataSet.Transactions.Rows(Me.DataGridTransaction.CurrentRowIndex).Delete()
             TransactionsTableAdapter.Update(InventoryDataSet.Transactions)
         End If
     End Sub
 
     Private Sub BtnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEdit.Click
-        If DataGridTransaction.CurrentRowIndex > -1 Then
+        If DataGridTransaction.CurrentRowIndex > -1 AndAlso DataGridTransaction.CurrentRowIndex < InventoryDataSet.Transactions.Rows.Count Then
             Dim label As String = InventoryDataSet.Transactions(Me.DataGridTransaction.CurrentRowIndex).Label
             Dim goodsAdapter As New InventoryDataSetTableAdapters.tblFinishedGoodsTableAdapter
             If goodsAdapter.FillByLabelCode(InventoryDataSet.tblFinishedGoods, label) = 0 Then

@@ -35,6 +35,13 @@ Public Class LookupAndHistoryTests
         SyncGoods()
         StopServer()
         LogIn()
+        Using empty As New FormTransaction
+            empty.Show()
+            empty.BtnDelete.PerformClick()
+            empty.BtnEdit.PerformClick()
+            Assert.True(empty.Visible)
+            Assert.Empty(Application.OpenForms.OfType(Of FormEdit)())
+        End Using
         ProcessLocate("100200301", New Guid("11111111-aaaa-4aaa-8aaa-000000000001"))
         ProcessShip("100200399", "S-1")
 
