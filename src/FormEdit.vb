@@ -38,12 +38,14 @@ Public Class FormEdit
             Me.TextBoxVoid.Text = ""
 
             Me.LabelDate.Visible = True
-            Me.TextBoxDate.Text = Format(_Row.Item("ReturnDate"), "yyyy-MM-dd")
+            Me.TextBoxDate.Visible = True
+            Me.TextBoxDate.Text = If(IsDBNull(_Row.Item("ReturnDate")), "", Format(_Row.Item("ReturnDate"), "yyyy-MM-dd"))
         ElseIf String.Compare(_Row.Item("Status"), "Void", True) = 0 Then
             Me.LabelVoid.Visible = True
             Me.TextBoxVoid.Visible = True
             Me.LabelDate.Visible = True
-            Me.TextBoxDate.Text = Format(_Row.Item("ReturnDate"), "yyyy-MM-dd")
+            Me.TextBoxDate.Visible = True
+            Me.TextBoxDate.Text = If(IsDBNull(_Row.Item("ReturnDate")), "", Format(_Row.Item("ReturnDate"), "yyyy-MM-dd"))
 
             Dim _VoidTA As New InventoryDataSetTableAdapters.VoidTableAdapter
             ' Only the first matching reason is shown; with no match the box keeps its previous

@@ -59,7 +59,7 @@ Public Class FormLookup
     ''' applied as a date.
     ''' </summary>
     Public Function GetValueAsString(ByVal row As System.Collections.Specialized.ListDictionary, ByVal [column] As String, Optional ByVal format As String = "") As String
-        If row(column) <> Nothing Then
+        If row(column) IsNot Nothing Then
             If format = "" Then
                 Return CStr(row(column))
             ElseIf format = "#,##0.00" Then
@@ -116,6 +116,7 @@ Public Class FormLookup
                         LabelDate.Visible = True
                         ' Void cases show the returndate column as their date.
                         TextBoxDate.Text = GetValueAsString(row, "returndate", "yyyy-MM-dd")
+                        TextBoxVoid.Text = ""
                         Dim vTable As New Scanners.InventoryDataSetTableAdapters.VoidTableAdapter()
                         ' Only the first reason for the void code is used.
                         For Each vRow As InventoryDataSet.VoidRow In (vTable.GetDataByCode(GetValueAsString(row, "voidcode"))).Rows
@@ -151,6 +152,7 @@ Public Class FormLookup
                         LabelDate.Visible = True
                         TextBoxDate.Visible = True
                         TextBoxDate.Text = If(fgRow.IsReturnDateNull, "N/A", fgRow.ReturnDate.ToString("yyyy-MM-dd"))
+                        TextBoxVoid.Text = ""
                         Dim vTable As New Scanners.InventoryDataSetTableAdapters.VoidTableAdapter()
                         For Each vRow As InventoryDataSet.VoidRow In (vTable.GetDataByCode(fgRow.VoidCode)).Rows
                             TextBoxVoid.Text = vRow.Reason

@@ -215,6 +215,8 @@ sender As Object, ByVal args As UnhandledExceptionEventArgs)
     Private Sub FormMenu_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Dim myCurrentDomain As AppDomain
         myCurrentDomain = AppDomain.CurrentDomain
+        RemoveHandler myCurrentDomain.UnhandledException, AddressOf _
+            MyUnhandledExceptionEventHandler
         AddHandler myCurrentDomain.UnhandledException, AddressOf _
             MyUnhandledExceptionEventHandler
 
@@ -225,6 +227,7 @@ sender As Object, ByVal args As UnhandledExceptionEventArgs)
             SyncUsers()
         End If
 
+        If _SyncTimer IsNot Nothing Then _SyncTimer.Dispose()
         _SyncTimer = New Timer(New TimerCallback(AddressOf SyncData), Nothing, 0, _SyncTimerInterval)
 
         Me._Wifi = New Microsoft.WindowsMobile.Status.SystemState(SystemProperty.ConnectionsWifiAdaptersPresent)

@@ -88,7 +88,8 @@ Public Class FormPackVerify
             If TextBoxTubeLabel.Text = c.Text Then
                 If TubeLabelScans = 0 Then
                     If QualityCurrent <> "" Then
-                        TubeLabelScans = 1
+                        ' The tube is counted below with the later ones, so it shows as 1.
+                        TubeLabelScans = 0
                         QualiyPrevious = QualityCurrent
                         lblMessage.Text = ""
                         TextBoxTubeLabel.Text = ""
@@ -163,7 +164,7 @@ Public Class FormPackVerify
     ''' </summary>
     Public Function GetValueAsString(ByVal row As Collections.Specialized.ListDictionary, ByVal column As String, Optional ByVal format As String = "") As String
 
-        If row(column) <> Nothing Then
+        If row(column) IsNot Nothing Then
             If format <> "" Then
                 If format = "#,##0.00" Then
                     Return CDbl(row(column)).ToString(format)
@@ -218,7 +219,8 @@ Public Class FormPackVerify
             If TextBoxTubeLabel.Text = c.Text Then
                 If TubeLabelScans = 0 Then
                     If QualityCurrent <> "" Then
-                        TubeLabelScans = 1
+                        ' The tube is counted below with the later ones, so it shows as 1.
+                        TubeLabelScans = 0
                         QualiyPrevious = QualityCurrent
                         lblMessage.Text = ""
                         TextBoxTubeLabel.Text = ""

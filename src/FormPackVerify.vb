@@ -274,13 +274,12 @@ Public Class FormPackVerify
 
     ''' <summary>
     ''' Reads row(column) and turns it into text. A missing key yields Nothing from ListDictionary,
-    ''' and VB's comparison also treats an empty string as equal to Nothing, so both cases return
-    ''' "N/A".
+    ''' and so does a null value; both return "N/A".
     ''' </summary>
     Public Function GetValueAsString(ByVal row As System.Collections.Specialized.ListDictionary, ByVal column As String, Optional ByVal format As String = "") As String
         Dim val As String
 
-        If row(column) <> Nothing Then
+        If row(column) IsNot Nothing Then
 
             If format <> "" Then
 

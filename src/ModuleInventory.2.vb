@@ -113,13 +113,14 @@ Partial Module ModuleInventory
 					Dim _Response As Collections.Specialized.ListDictionary = SubmitRequest(_Request)
 
 					''Validating Response
-					If (_Response IsNot Nothing And _Response("success") = True) Then dr.IsSynced = True
+					If (_Response IsNot Nothing AndAlso _Response("success") = True) Then dr.IsSynced = True
 				Catch ex As Exception
 				End Try
 			Next
 
 			_dsTransaction.Update(_Data)
 		Catch ex As Exception
+			Return False
 		End Try
 		Return True
 	End Function
@@ -214,13 +215,14 @@ Partial Module ModuleInventory
 					End If
 				Next
 				System.Threading.Thread.Sleep(5000)
-				SyncGoods()
+				Return SyncGoods()
 
 			Else
 				Return False
 			End If
 
 		Catch ex As Exception
+			Return False
 		End Try
 		Return True
 	End Function
@@ -280,7 +282,7 @@ Partial Module ModuleInventory
 		Else
 			_dsUserAdapter.InsertQuery(firstname, lastname, True, _Guid)
 		End If
-
+		Return True
 	End Function
 
 	''' <summary>

@@ -9,7 +9,7 @@ Public Class BackgroundSyncTests
         users.InsertQuery("Anna", "Baker", True, New Guid("6f1c2a9e-3b1d-4c55-9a0e-1d2f3a4b5c61"))
         LogIn()
         ProcessInventory("100200301", New Guid("11111111-aaaa-4aaa-8aaa-000000000001"))
-        AddNewUser("Gus", "Ivy")
+        Assert.True(AddNewUser("Gus", "Ivy"))
 
         StartServer()
         WhenOpen(Of FormLogin)(Sub(login) login.ButtonReturn.PerformClick())

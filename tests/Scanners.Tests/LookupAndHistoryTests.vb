@@ -67,5 +67,15 @@ Public Class LookupAndHistoryTests
             form.BtnDelete.PerformClick()
         End Using
         Assert.Equal("100200399", New TransactionsTableAdapter().GetData().Single().Label)
+
+        ProcessLocate("100200306", New Guid("11111111-aaaa-4aaa-8aaa-000000000001"))
+        Using form As New FormTransaction
+            form.Show()
+            form.DataGridTransaction.CurrentRowIndex = 1
+            form.BtnEdit.PerformClick()
+            Using edit As FormEdit = Application.OpenForms.OfType(Of FormEdit).Single()
+                Assert.True(edit.TextBoxDate.Visible)
+            End Using
+        End Using
     End Sub
 End Class
