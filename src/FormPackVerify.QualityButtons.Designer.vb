@@ -20,7 +20,7 @@ Partial Class FormPackVerify
     Private Sub InitializeComponent()
         Me.mainMenu1 = New System.Windows.Forms.MainMenu
         Me.ButtonReturn = New System.Windows.Forms.Button
-        Me.c = New System.Windows.Forms.TextBox
+        Me.TextBoxBoxLabel = New System.Windows.Forms.TextBox
         Me.BoxLabel = New System.Windows.Forms.Label
         Me.Barcode21 = New Symbol.Barcode2.Design.Barcode2
         Me.TubeLabel = New System.Windows.Forms.Label
@@ -48,13 +48,13 @@ Partial Class FormPackVerify
         Me.ButtonReturn.TabIndex = 12
         Me.ButtonReturn.Text = "Back"
         '
-        'c
+        'TextBoxBoxLabel
         '
-        Me.c.Location = New System.Drawing.Point(123, 23)
-        Me.c.Name = "c"
-        Me.c.Size = New System.Drawing.Size(99, 21)
-        Me.c.TabIndex = 11
-        Me.c.Visible = False
+        Me.TextBoxBoxLabel.Location = New System.Drawing.Point(123, 23)
+        Me.TextBoxBoxLabel.Name = "TextBoxBoxLabel"
+        Me.TextBoxBoxLabel.Size = New System.Drawing.Size(99, 21)
+        Me.TextBoxBoxLabel.TabIndex = 11
+        Me.TextBoxBoxLabel.Visible = False
         '
         'BoxLabel
         '
@@ -287,7 +287,7 @@ Partial Class FormPackVerify
         Me.Controls.Add(Me.TextBoxTubeLabel)
         Me.Controls.Add(Me.TubeLabel)
         Me.Controls.Add(Me.ButtonReturn)
-        Me.Controls.Add(Me.c)
+        Me.Controls.Add(Me.TextBoxBoxLabel)
         Me.Controls.Add(Me.BoxLabel)
         Me.Menu = Me.mainMenu1
         Me.Name = "FormPackVerify"
@@ -297,7 +297,7 @@ Partial Class FormPackVerify
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents c As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxBoxLabel As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxTubeLabel As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxQuality As System.Windows.Forms.TextBox
     Friend WithEvents QualityD As System.Windows.Forms.RadioButton

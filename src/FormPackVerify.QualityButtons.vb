@@ -4,7 +4,7 @@ Imports System.Collections
 
 Public Class FormPackVerify
     ''' <summary>
-    ''' QualityCurrent holds the grade clicked since the last scan. QualiyPrevious holds the grade
+    ''' QualityCurrent holds the grade clicked since the last scan. QualityPrevious holds the grade
     ''' accepted with the box or an earlier tube, and later tubes are checked against it.
     ''' </summary>
     Dim CaseID As String = ""
@@ -14,7 +14,7 @@ Public Class FormPackVerify
     ''' Starts as "X" so it matches no grade and not "" until a scan made with a grade sets it.
     ''' Reset sets it to "" instead.
     ''' </summary>
-    Dim QualiyPrevious As String = "X"
+    Dim QualityPrevious As String = "X"
 
     Private Sub FormPackVerify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Turn the scanner on when the form opens
@@ -47,13 +47,13 @@ Public Class FormPackVerify
     ''' Clearing the box label makes the next scan count as a box again. The count restarts at zero.
     ''' </summary>
     Private Sub ButtonReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
-        c.Text = ""
+        TextBoxBoxLabel.Text = ""
         lblProblem.Visible = False
         lblMessage.Text = ""
         TubeLabelScans = 0
-        c.Focus()
+        TextBoxBoxLabel.Focus()
         QualityCurrent = ""
-        QualiyPrevious = ""
+        QualityPrevious = ""
     End Sub
 
     Private Sub ButtonReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReturn.Click
@@ -68,11 +68,11 @@ Public Class FormPackVerify
         Dim scanData As Symbol.Barcode2.ScanData = scanDataCollection.GetFirst
         ' The box label is stored even when no grade was picked. The warning does not undo this,
         ' so the next scan is already treated as a tube.
-        If String.IsNullOrEmpty(c.Text) Then
-            c.Text = scanData.Text
+        If String.IsNullOrEmpty(TextBoxBoxLabel.Text) Then
+            TextBoxBoxLabel.Text = scanData.Text
 
             If QualityCurrent <> "" Then
-                QualiyPrevious = QualityCurrent
+                QualityPrevious = QualityCurrent
                 lblMessage.Text = ""
                 lblProblem.Visible = False
                 Refresh()
@@ -85,12 +85,12 @@ Public Class FormPackVerify
         Else
             TextBoxTubeLabel.Text = scanData.Text
             ' A tube counts only if its text equals the stored box label exactly.
-            If TextBoxTubeLabel.Text = c.Text Then
+            If TextBoxTubeLabel.Text = TextBoxBoxLabel.Text Then
                 If TubeLabelScans = 0 Then
                     If QualityCurrent <> "" Then
                         ' The tube is counted below with the later ones, so it shows as 1.
                         TubeLabelScans = 0
-                        QualiyPrevious = QualityCurrent
+                        QualityPrevious = QualityCurrent
                         lblMessage.Text = ""
                         TextBoxTubeLabel.Text = ""
                         lblProblem.Visible = False
@@ -101,7 +101,7 @@ Public Class FormPackVerify
                         TextBoxTubeLabel.Text = ""
                         lblProblem.Visible = True
                     End If
-                ElseIf QualiyPrevious <> QualityCurrent Then
+                ElseIf QualityPrevious <> QualityCurrent Then
                     Beep()
                     lblMessage.Text = "PROBLEM, Qualities don't match!"
                     TextBoxTubeLabel.Text = ""
@@ -109,7 +109,7 @@ Public Class FormPackVerify
                 End If
                 ' A tube scanned with a grade other than the accepted one warns and is not
                 ' counted.
-                If QualiyPrevious <> QualityCurrent Then
+                If QualityPrevious <> QualityCurrent Then
                     Beep()
                     lblMessage.Text = "PROBLEM, Qualities don't match!"
                     TextBoxTubeLabel.Text = ""
@@ -152,9 +152,9 @@ Public Class FormPackVerify
 
         lblMessage.Text = ""
         ' Clearing the box label makes the next scan a box.
-        lblMessage.Text = c.Text & " tube label has been scanned successfully "
-        c.Text = ""
-        c.Focus()
+        lblMessage.Text = TextBoxBoxLabel.Text & " tube label has been scanned successfully "
+        TextBoxBoxLabel.Text = ""
+        TextBoxBoxLabel.Focus()
     End Sub
 
     ''' <summary>
@@ -208,7 +208,7 @@ Public Class FormPackVerify
         If String.IsNullOrEmpty(TextBoxTubeLabel.Text) Then
             lblProblem.Visible = False
             If QualityCurrent <> "" Then
-                QualiyPrevious = QualityCurrent
+                QualityPrevious = QualityCurrent
             Else
                 Beep()
                 lblMessage.Text = "Please pick a quality before scanning box."
@@ -216,12 +216,12 @@ Public Class FormPackVerify
                 lblProblem.Visible = True
             End If
         Else
-            If TextBoxTubeLabel.Text = c.Text Then
+            If TextBoxTubeLabel.Text = TextBoxBoxLabel.Text Then
                 If TubeLabelScans = 0 Then
                     If QualityCurrent <> "" Then
                         ' The tube is counted below with the later ones, so it shows as 1.
                         TubeLabelScans = 0
-                        QualiyPrevious = QualityCurrent
+                        QualityPrevious = QualityCurrent
                         lblMessage.Text = ""
                         TextBoxTubeLabel.Text = ""
                         lblProblem.Visible = False
@@ -232,13 +232,13 @@ Public Class FormPackVerify
                         TextBoxTubeLabel.Text = ""
                         lblProblem.Visible = True
                     End If
-                ElseIf QualiyPrevious <> QualityCurrent Then
+                ElseIf QualityPrevious <> QualityCurrent Then
                     Beep()
                     lblMessage.Text = "PROBLEM, Qualities don't match!"
                     TextBoxTubeLabel.Text = ""
                     lblProblem.Visible = True
                 End If
-                If QualiyPrevious <> QualityCurrent Then
+                If QualityPrevious <> QualityCurrent Then
                     Beep()
                     lblMessage.Text = "PROBLEM, Qualities don't match!"
                     TextBoxTubeLabel.Text = ""

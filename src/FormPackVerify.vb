@@ -23,7 +23,7 @@ Public Class FormPackVerify
     Dim TubeScanned As Boolean = False
     Dim QualityScanned As Boolean = False
     Dim QualityCurrent As String = ""
-    Dim QualiyPrevious As String = "X"
+    Dim QualityPrevious As String = "X"
 
     Private Sub FormPackVerify_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -75,7 +75,7 @@ Public Class FormPackVerify
         txtBoxLabel.Focus()
 
         QualityCurrent = ""
-        QualiyPrevious = ""
+        QualityPrevious = ""
 
     End Sub
 
