@@ -15,7 +15,7 @@ Public Class FormEdit
         Call LoadData()
     End Sub
 
-    Private Sub FormLocate_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub FormEdit_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
     End Sub
 
     Private Sub ButtonReturn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReturn.Click

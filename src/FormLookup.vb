@@ -26,7 +26,7 @@ Public Class FormLookup
     ''' The scanner is switched off before it is disposed. Any error is ignored so closing the form
     ''' does not fail on scanner errors.
     ''' </summary>
-    Private Sub FormLocate_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+    Private Sub FormLookup_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         Try
             If (Barcode21.EnableScanner = True) Then
                 Barcode21.EnableScanner = False

@@ -28,7 +28,7 @@ Public Class FormPackVerify
         End Try
     End Sub
 
-    Private Sub FormLocate_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+    Private Sub FormPackVerify_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
 
         'Turn the scanner off and release it on closing form
         Try

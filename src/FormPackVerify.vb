@@ -41,7 +41,7 @@ Public Class FormPackVerify
         End Try
     End Sub
 
-    Private Sub FormLocate_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub FormPackVerify_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
 
         Try
             ' The scanner is turned off before Dispose and the field is cleared, so no further

@@ -9,7 +9,7 @@ Public Class FormRefresh
         Me.Close()
     End Sub
 
-    Private Sub FormLocate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormRefresh_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

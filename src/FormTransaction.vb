@@ -2,7 +2,7 @@ Public Class FormTransaction
     Private Sub ButtonReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub FormLookup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormTransaction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is True, so each load replaces the Transactions rows rather than
         ' appending to them.
         Me.TransactionsTableAdapter.Fill(Me.InventoryDataSet.Transactions)
