@@ -151,8 +151,6 @@ Public Class FormMenu
 
     Public Sub MyUnhandledExceptionEventHandler( _
 sender As Object, ByVal args As UnhandledExceptionEventArgs)
-        Dim ex As Exception = _
-            CType(args.ExceptionObject, Exception)
 
     End Sub
 

@@ -96,8 +96,6 @@ Partial Module ModuleInventory
 				Try
 					''Preparing Dictionary
 					Dim _Request As New Dictionary(Of String, Object)
-					Dim _TransactionGuid As Guid
-					_TransactionGuid = Guid.NewGuid
 					_Request("rt") = ScannerAPI.RequestType.NewTransaction
 					_Request("label") = dr.Label
 					_Request("shipment") = dr.Shipment

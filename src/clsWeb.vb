@@ -51,7 +51,7 @@ Module clsWeb
 
         Next
 
-        Return ResultStr.ToString.ToUpper()
+        Return ResultStr.ToUpper()
 
     End Function
 End Module
